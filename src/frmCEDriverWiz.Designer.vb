@@ -1,0 +1,56 @@
+Partial Class frmCEDriverWiz
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents chkAdavncedIOCTLs As System.Windows.Forms.RadioButton
+    Friend WithEvents chkNoIOCTLs As System.Windows.Forms.RadioButton
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents cmdSelectAll As System.Windows.Forms.Button
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents cmdFileWiz As System.Windows.Forms.Button
+    Friend WithEvents Timer2 As System.Windows.Forms.Timer
+    Friend WithEvents grpCEVersioon As System.Windows.Forms.GroupBox
+    Friend WithEvents radC7 As System.Windows.Forms.RadioButton
+    Friend WithEvents radCE6 As System.Windows.Forms.RadioButton
+    Friend WithEvents cmdAutoLaunch As System.Windows.Forms.Button
+    Friend WithEvents Timer3 As System.Windows.Forms.Timer
+    Friend WithEvents chkStdAfx As System.Windows.Forms.CheckBox
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents txtVendor As System.Windows.Forms.TextBox
+    Friend WithEvents PublishToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ShowowDevProjsInCatalogToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PublishDriverToCatalog_ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CEDriverWizWebToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CEComponentWizWebToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents JallabexcomWebToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CheckBox13 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox12 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox11 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox10 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox9 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox8 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox7 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox6 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox5 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox4 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
+    Friend WithEvents ShapeContainer1 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents RectangleShape2 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents RectangleShape3 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents RectangleShape1 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents LineShape1 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents MaxOpenContext As System.Windows.Forms.NumericUpDown
+    Friend WithEvents MaxDevContext As System.Windows.Forms.NumericUpDown
+    Friend WithEvents chkOpenContext As System.Windows.Forms.CheckBox
+    Friend WithEvents chkDeviceContext As System.Windows.Forms.CheckBox
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents RectangleShape6 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents CheckBox16 As System.Windows.Forms.CheckBox
+    Friend WithEvents LineShape2 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents chkPowerIOCTLs As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSharedMemory As System.Windows.Forms.CheckBox
+End Class
