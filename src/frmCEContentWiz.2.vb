@@ -684,7 +684,7 @@ Partial Public Class frmCEContentWiz
     End Sub
 
 
-    Private Sub NameToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NameToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NameToolStripMenuItem1.Click, DescriptionToolStripMenuItem1.Click, CommentToolStripMenuItem.Click, VendorToolStripMenuItem1.Click
         MetaData(sender, e)
 
     End Sub

@@ -48,6 +48,10 @@ Partial Public Class frmCEContentWiz
     Private counter As Integer
 
     Private Vendor As String
+    Private Description As String
+    Private Comment As String
+    Private OSVersion As String
+    Private ContextMenuStrip1_Location As Point
     Private OriginalsPart1 As String
     Private OriginalsPart2 As String
 
@@ -58,7 +62,7 @@ Partial Public Class frmCEContentWiz
     Public Shared Property SubProjDir As String
     Public Shared FlatReleaseDir As String
 
-    Private Sub frmFileWiz_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmFileWiz_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim command As String()
         Dim tmp As String
 
@@ -583,5 +587,49 @@ Partial Public Class frmCEContentWiz
 
     End Sub
 
+
+    ''' <summary>
+    ''' Empties the grid and sets the component details to their defaults.
+    ''' </summary>
+    Private Sub Reset()
+        filesGridView.Rows.Clear()
+        txtProjName.Text = "MyProject"
+        Description = ""
+        Comment = ""
+        Vendor = frmCEDriverWiz.txtVendor.Text
+        OSVersionToolStripMenuItem_Click(ToolStripMenuItem4, Nothing)
+        saved = False
+    End Sub
+
+    Private Sub OSVersionToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem4.Click, ToolStripMenuItem5.Click, ToolStripMenuItem6.Click
+        For Each item As ToolStripMenuItem In OSVersionToolStripMenuItem1.DropDownItems
+            item.Checked = item Is sender
+        Next
+        OSVersion = sender.Text.Replace("&", "")
+    End Sub
+
+    ''' <summary>
+    ''' A valid name has at least three characters: a letter, then letters, digits or underscores.
+    ''' </summary>
+    Private Function IsNameValid() As Boolean
+        Return System.Text.RegularExpressions.Regex.IsMatch(txtProjName.Text, "\A[a-zA-Z][_a-zA-Z0-9]{2,}\z")
+    End Function
+
+    Private Sub GenerateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GenerateToolStripMenuItem.Click
+        ProjectAborted = False
+        CheckFilenamesForSpaces()
+        If ProjectAborted Then Return
+        writeMetadata()
+        DoCopyFiles()
+        If ProjectAborted Then Return
+        frmCEDriverWiz.DoContentWizProject()
+        If frmCEDriverWiz.ProjectAborted Then Return
+        DoBib()
+        DoReg()
+
+        MessageBox.Show(frmCEDriverWiz.Prompt, "CEComponentWiz: " & SubProjName, MessageBoxButtons.OK, MessageBoxIcon.Information)
+        saved = True
+        PlaceDevelopmentComponentInCatalogToolStripMenuItem.Enabled = True
+    End Sub
 
 End Class

@@ -29,74 +29,130 @@ Partial Public Class frmCEDriverWiz
             My.Computer.FileSystem.CreateDirectory(SourceStream)
         End If
 
+        Using sw As StreamWriter = New StreamWriter(DirDestFile)
+            Using sr As StreamReader = New StreamReader(DirReadFile)
+                ' Each %StreamDriver% token becomes the stream name. For example, with a
+                ' stream name of Foo, "%StreamDriver%_Driver" becomes "Foo_Driver".
+                WriteSegments(sr, sw, Function(line) line.Replace("%StreamDriver%", streamName))
+            End Using
+        End Using
+
+    End Sub
+
+    ''' <summary>
+    ''' Writes the template lines of sr to sw, each changed by Convert. Tagged blocks are kept or
+    ''' dropped according to the code-segment options, and lines holding IGNORE_LINE are dropped.
+    ''' </summary>
+    Private Sub WriteSegments(ByVal sr As StreamReader, ByVal sw As StreamWriter, ByVal Convert As Func(Of String, String))
         Dim stackIndexes As New Stack(Of Integer)
         Dim stackLocation As Integer
         stackIndexes.Push(-1)
         stackLocation = -1
-        Using sw As StreamWriter = New StreamWriter(DirDestFile)
-            Dim dirsline As String
-            Using sr As StreamReader = New StreamReader(DirReadFile)
-                While (Not sr.EndOfStream)
-                    dirsline = sr.ReadLine()
-                    ' Each %StreamDriver% token becomes the stream name. For example, with a
-                    ' stream name of Foo, "%StreamDriver%_Driver" becomes "Foo_Driver".
-                    dirsline = dirsline.Replace("%StreamDriver%", streamName)
-                    Dim needSkip As Boolean = False
-                    If stackIndexes.Peek <> -1 Then
-                        ' The -1 sentinel at the bottom of the stack means the line is outside
-                        ' every tagged segment. Inside a segment whose option is unchecked, every
-                        ' line is dropped, including nested tags and their contents. The
-                        ' closing-tag line is always dropped.
-                        If InCodeFlags(stackIndexes.Peek) = True And CodeSegmentIsChecked(CodeSegments(stackIndexes.Peek)) = False Then
+        ReDim InCodeFlags(CodeSegments.Count)
+        Dim dirsline As String
+        While (Not sr.EndOfStream)
+            dirsline = Convert(sr.ReadLine())
+            Dim needSkip As Boolean = False
+            If stackIndexes.Peek <> -1 Then
+                ' The -1 sentinel at the bottom of the stack means the line is outside
+                ' every tagged segment. Inside a segment whose option is unchecked, every
+                ' line is dropped, including nested tags and their contents. The
+                ' closing-tag line is always dropped.
+                If InCodeFlags(stackIndexes.Peek) = True And CodeSegmentIsChecked(CodeSegments(stackIndexes.Peek)) = False Then
+                    needSkip = True
+                End If
+                If InStr(dirsline, "<") > 0 And InStr(dirsline, ">") > 0 Then
+                    If InStr(dirsline, "<") < InStr(dirsline, ">") Then
+                        ' Only the closing tag of the innermost open segment ends it. The
+                        ' pop exposes the previous segment, or the -1 sentinel, so the
+                        ' next Peek never runs on an empty stack.
+                        If InStr(dirsline, "</" & CodeSegments(stackIndexes.Peek) & ">") > 0 Then
+                            InCodeFlags(stackIndexes.Peek) = False
+                            If stackIndexes.Count > 0 Then stackIndexes.Pop()
+                            stackLocation = stackIndexes.Peek()
                             needSkip = True
                         End If
-                        If InStr(dirsline, "<") > 0 And InStr(dirsline, ">") > 0 Then
-                            If InStr(dirsline, "<") < InStr(dirsline, ">") Then
-                                ' Only the closing tag of the innermost open segment ends it. The
-                                ' pop exposes the previous segment, or the -1 sentinel, so the
-                                ' next Peek never runs on an empty stack.
-                                If InStr(dirsline, "</" & CodeSegments(stackIndexes.Peek) & ">") > 0 Then
-                                    InCodeFlags(stackIndexes.Peek) = False
-                                    If stackIndexes.Count > 0 Then stackIndexes.Pop()
-                                    stackLocation = stackIndexes.Peek()
+                    End If
+                End If
+
+            End If
+            If needSkip = False Then
+                If InStr(dirsline, "<") > 0 And InStr(dirsline, ">") > 0 Then
+                    If InStr(dirsline, "<") < InStr(dirsline, ">") Then
+                        For i = 0 To CodeSegments.Count - 1
+                            ' A line with several opening tags pushes each of them. An
+                            ' opening tag never matches its closing tag, because "<name>"
+                            ' does not occur in "</name>". The tag line itself is never
+                            ' written.
+                            If InStr(dirsline, CodeSegments(i) & ">") > 0 Then
+                                If InStr(dirsline, "<" & CodeSegments(i) & ">") > 0 Then
+                                    InCodeFlags(i) = True
                                     needSkip = True
+                                    stackIndexes.Push(i)
+                                    stackLocation = i
                                 End If
                             End If
-                        End If
+                        Next
 
                     End If
-                    If needSkip = False Then
-                        If InStr(dirsline, "<") > 0 And InStr(dirsline, ">") > 0 Then
-                            If InStr(dirsline, "<") < InStr(dirsline, ">") Then
-                                For i = 0 To CodeSegments.Count - 1
-                                    ' A line with several opening tags pushes each of them. An
-                                    ' opening tag never matches its closing tag, because "<name>"
-                                    ' does not occur in "</name>". The tag line itself is never
-                                    ' written.
-                                    If InStr(dirsline, CodeSegments(i) & ">") > 0 Then
-                                        If InStr(dirsline, "<" & CodeSegments(i) & ">") > 0 Then
-                                            InCodeFlags(i) = True
-                                            needSkip = True
-                                            stackIndexes.Push(i)
-                                            stackLocation = i
-                                        End If
-                                    End If
-                                Next
+                End If
 
-                            End If
-                        End If
+                If needSkip = False And Not dirsline.Contains(IGNORE_LINE) Then
+                    sw.WriteLine(dirsline)
+                End If
 
-                        If needSkip = False Then
-                            sw.WriteLine(dirsline)
-                        End If
-
-                    End If
-                End While
-            End Using
-        End Using
-
+            End If
+        End While
 
     End Sub
+
+    ''' <summary>
+    ''' Creates the subproject from the template folder Temp\txtProject\ProjectSourceDir. The
+    ''' content template goes straight into Project.StreamDir, any other into its own folder there,
+    ''' named with the stream name in place of OldStream. Returns False when ProjectAborted is set.
+    ''' </summary>
+    Private Function DoProject(ByVal ProjectSourceDir As String) As Boolean
+        Dim SourceDir As String = My.Computer.FileSystem.SpecialDirectories.Temp & "\" & txtProject.Text & "\" & ProjectSourceDir
+        Dim DestinationDir As String = Project.StreamDir
+
+        If ProjectSourceDir <> ContentWizDir Then
+            DestinationDir = DestinationDir & "\" & ProjectSourceDir.Replace(OldStream, streamName)
+        End If
+        If Not Directory.Exists(SourceDir) Then
+            MessageBox.Show("Template folder not found: " & SourceDir, "CEDriverWiz", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            ProjectAborted = True
+            Return False
+        End If
+        Project.SubDir = DestinationDir
+        SubProjectList = SubProjectList & DestinationDir & vbCrLf
+
+        Try
+            Directory.CreateDirectory(DestinationDir)
+            For Each SourceFile As FileInfo In New DirectoryInfo(SourceDir).GetFiles()
+                Using sr As StreamReader = New StreamReader(SourceFile.FullName)
+                    Using sw As StreamWriter = New StreamWriter(DestinationDir & "\" & SourceFile.Name.Replace(OldStream, streamName))
+                        WriteSegments(sr, sw, AddressOf ConvertLine)
+                    End Using
+                End Using
+            Next
+        Catch ex As Exception
+            MessageBox.Show("Creating " & DestinationDir & " failed." & vbCrLf & ex.Message, "CEDriverWiz", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            ProjectAborted = True
+            Return False
+        End Try
+
+        If DestinationDir.Contains("3rdParty") Then MoveCatalogFile(streamName, DestinationDir)
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Puts the project's names and details in place of the template's tokens.
+    ''' </summary>
+    Private Function ConvertLine(ByVal line As String) As String
+        Return line.Replace(OldStream, streamName).Replace(OldPrefix, txtStreamPrefix.Text) _
+            .Replace("%_VENDOR%", Project.Vendor).Replace("%_DESCRIPTION%", Project.Description) _
+            .Replace("%_COMMENT%", Project.Comment).Replace("%_OSVERSION%", OSVersion)
+    End Function
 
     Private Sub cmdCreateDriver_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDriver.Click
         '04/15/2011
