@@ -689,6 +689,76 @@ Partial Public Class frmCEContentWiz
 
     End Sub
 
+    ''' <summary>
+    ''' Lets the user pick files of the menu item's kind and adds a row for each: modules as
+    ''' MODULES, the rest as FILES, in the image except for .reg files, whose entries DoReg merges.
+    ''' </summary>
+    Private Sub GetContent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ModulesToolStripMenuItem.Click, ImagesToolStripMenuItem.Click, DocumentsToolStripMenuItem.Click, MediaToolStripMenuItem.Click, OtherToolStripMenuItem.Click, FromFlatReleaseDirToolStripMenuItem.Click, RegistryEntriesToolStripMenuItem.Click
+        If sender Is ModulesToolStripMenuItem Then
+            OpenFileDialog1.Filter = "Modules (*.dll;*.exe)|*.dll;*.exe"
+        ElseIf sender Is ImagesToolStripMenuItem Then
+            OpenFileDialog1.Filter = "Images (*.bmp;*.jpg;*.gif;*.png;*.ico)|*.bmp;*.jpg;*.gif;*.png;*.ico"
+        ElseIf sender Is DocumentsToolStripMenuItem Then
+            OpenFileDialog1.Filter = "Documents (*.txt;*.htm;*.html;*.xml;*.pdf;*.doc)|*.txt;*.htm;*.html;*.xml;*.pdf;*.doc"
+        ElseIf sender Is MediaToolStripMenuItem Then
+            OpenFileDialog1.Filter = "Media (*.wav;*.mp3;*.wma;*.wmv;*.avi)|*.wav;*.mp3;*.wma;*.wmv;*.avi"
+        ElseIf sender Is RegistryEntriesToolStripMenuItem Then
+            OpenFileDialog1.Filter = "Registry Entries (*.reg)|*.reg"
+        Else
+            OpenFileDialog1.Filter = "All files (*.*)|*.*"
+        End If
+        OpenFileDialog1.InitialDirectory = If(sender Is FromFlatReleaseDirToolStripMenuItem, FlatReleaseDir, "")
+        OpenFileDialog1.FileName = ""
+        OpenFileDialog1.Multiselect = True
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Return
 
+        For Each fileName As String In OpenFileDialog1.FileNames
+            Dim row As DataGridViewRow = filesGridView.Rows(filesGridView.Rows.Add())
+            For Each column As DataGridViewColumn In filesGridView.Columns
+                If TypeOf column Is DataGridViewCheckBoxColumn Then row.Cells(column.Index).Value = False
+            Next
+            row.Cells("colFile").Value = System.IO.Path.GetFileName(fileName)
+            row.Cells("Path").Value = fileName
+            row.Cells("Type").Value = If(sender Is ModulesToolStripMenuItem, "MODULES", "FILES")
+            row.Cells("colBib").Value = System.IO.Path.GetExtension(fileName).ToLower() <> ".reg"
+            row.Cells("ShortcutFolder").Value = "None"
+            row.Cells("Flags").Value = ""
+        Next
+    End Sub
+
+    Private Sub ClearToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearToolStripMenuItem.Click
+        filesGridView.Rows.Clear()
+    End Sub
+
+    ''' <summary>
+    ''' Removes the rows that CheckFilenamesForSpaces marked as invalid.
+    ''' </summary>
+    Private Sub RemoveHighlightedToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveHighlightedToolStripMenuItem1.Click
+        For x As Integer = filesGridView.Rows.Count - 1 To 0 Step -1
+            If filesGridView.Rows(x).Tag IsNot Nothing AndAlso Not filesGridView.Rows(x).Tag Then
+                filesGridView.Rows.RemoveAt(x)
+            End If
+        Next
+    End Sub
+
+    Private Sub WebAddressToClipboardToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WebAddressToClipboardToolStripMenuItem.Click
+        frmCEDriverWiz.WebAddressToClipboardToolStripMenuItem_Click(sender, e)
+    End Sub
+
+    Private Sub CEDriverWizWebToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CEDriverWizWebToolStripMenuItem.Click
+        frmCEDriverWiz.CEDriverWizWebToolStripMenuItem_Click(sender, e)
+    End Sub
+
+    Private Sub CEDriverWizTemplatesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CEDriverWizTemplatesToolStripMenuItem.Click
+        frmCEDriverWiz.CEDriverWizTemplatesWebToolStripMenuItem_Click(sender, e)
+    End Sub
+
+    Private Sub JallabexcomWebToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles JallabexcomWebToolStripMenuItem.Click
+        frmCEDriverWiz.JallabexcomWebToolStripMenuItem_Click(sender, e)
+    End Sub
+
+    Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
+        ContentAboutBox1.ShowDialog()
+    End Sub
 
 End Class

@@ -613,7 +613,7 @@ Partial Public Class frmCEDriverWiz
     Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem1.Click
         ContentAboutBox1.ShowDialog()
     End Sub
-    Private Sub WebAddressToClipboardToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Friend Sub WebAddressToClipboardToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Clipboard.SetText("http://componentwiz.example")
         ' The message reads the clipboard back, so it shows what was actually stored.
         MessageBox.Show(Clipboard.GetText() & vbCrLf & vbCrLf & "Paste URL into a web browser", "Clipboard contents is now:", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -622,13 +622,13 @@ Partial Public Class frmCEDriverWiz
     ''' <summary>
     ''' Both web menu items copy the same address.
     ''' </summary>
-    Private Sub CEDriverWizWebToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CEDriverWizWebToolStripMenuItem.Click, CEComponentWizWebToolStripMenuItem.Click
+    Friend Sub CEDriverWizWebToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CEDriverWizWebToolStripMenuItem.Click, CEComponentWizWebToolStripMenuItem.Click
         Clipboard.SetText("http://driverwiz.example")
         MessageBox.Show(Clipboard.GetText() & vbCrLf & vbCrLf & "Paste URL into a web browser", "Clipboard contents is now:", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
 
-    Private Sub JallabexcomWebToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles JallabexcomWebToolStripMenuItem.Click
+    Friend Sub JallabexcomWebToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles JallabexcomWebToolStripMenuItem.Click
         Clipboard.SetText("http://www.devices-community.example")
         MessageBox.Show(Clipboard.GetText() & vbCrLf & vbCrLf & "Paste URL into a web browser", "Clipboard contents is now:", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
@@ -638,8 +638,18 @@ Partial Public Class frmCEDriverWiz
         MessageBox.Show(Clipboard.GetText() & vbCrLf & vbCrLf & "Paste URL into a web browser", "Clipboard contents is now:", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
-    Private Sub CEDriverWizTemplatesWebToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CEDriverWizTemplatesWebToolStripMenuItem.Click
+    Friend Sub CEDriverWizTemplatesWebToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CEDriverWizTemplatesWebToolStripMenuItem.Click
         Clipboard.SetText("http://driverwiztemplates.example")
+        MessageBox.Show(Clipboard.GetText() & vbCrLf & vbCrLf & "Paste URL into a web browser", "Clipboard contents is now:", MessageBoxButtons.OK, MessageBoxIcon.Information)
+    End Sub
+
+    Private Sub CEDriverWizTwitterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CEDriverWizTwitterToolStripMenuItem.Click
+        Clipboard.SetText("http://twitter.driverwiz.example")
+        MessageBox.Show(Clipboard.GetText() & vbCrLf & vbCrLf & "Paste URL into a web browser", "Clipboard contents is now:", MessageBoxButtons.OK, MessageBoxIcon.Information)
+    End Sub
+
+    Private Sub Embedded101comWebToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Embedded101comWebToolStripMenuItem.Click
+        Clipboard.SetText("http://www.embedded101.example")
         MessageBox.Show(Clipboard.GetText() & vbCrLf & vbCrLf & "Paste URL into a web browser", "Clipboard contents is now:", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 

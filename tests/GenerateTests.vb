@@ -1,0 +1,25 @@
+Public Class GenerateTests
+
+    <Fact>
+    Public Sub GenerateWritesTheComponentIntoTheOSDesign()
+        Using w As New Wizard()
+            w.AddFiles(w.Form.ModulesToolStripMenuItem, "tool.dll")
+            w.AddFiles(w.Form.DocumentsToolStripMenuItem, "readme.txt")
+            w.Form.txtProjName.Text = "MyComp"
+
+            w.Click(w.Form.GenerateToolStripMenuItem)
+
+            Assert.Contains("DisplayName=""MyComp""", File.ReadAllText(w.ComponentFile("MyComp.pbpxml")))
+            Assert.Contains("<Title>MyComp</Title>", File.ReadAllText(w.ComponentFile("MyComp.pbcxml")))
+            Assert.Contains("TARGETNAME=MyComp", File.ReadAllText(w.ComponentFile("sources")))
+            Assert.True(File.Exists(w.ComponentFile("PostLink.bat")))
+            Assert.True(File.Exists(w.ComponentFile("Resources/tool.dll")))
+            Assert.True(File.Exists(w.ComponentFile("Resources/readme.txt")))
+            Dim bib = File.ReadAllText(w.ComponentFile("MyComp.bib"))
+            Assert.Matches("MODULES[^;]*;Name[\s\S]*tool\.dll[\s\S]*FILES[\s\S]*readme\.txt", bib)
+            Assert.Contains(";#MyComp", File.ReadAllText(w.ComponentFile("MyComp.reg")))
+            Assert.True(w.Form.PlaceDevelopmentComponentInCatalogToolStripMenuItem.Enabled)
+        End Using
+    End Sub
+
+End Class

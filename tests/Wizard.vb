@@ -1,0 +1,93 @@
+Imports CEDriverWiz
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Opens the main window on a fresh OS design folder, as the program does at its start, and
+''' answers the dialogs that the window opens while a test acts on it.
+''' </summary>
+Public Class Wizard
+    Implements IDisposable
+
+    Public ReadOnly Form As frmCEContentWiz
+    Public ReadOnly OSDesign As String = Path.Combine(Path.GetTempPath(), "cewiz-" & Guid.NewGuid().ToString("N"))
+    Public ReadOnly Content As String = Path.Combine(OSDesign, "content")
+    ''' <summary>The captions and texts of the dialogs answered so far.</summary>
+    Public ReadOnly Seen As New List(Of String)
+    Private ReadOnly answers As New Queue(Of Object)
+    Private WithEvents timer As New Timer With {.Interval = 50}
+
+    Public Sub New()
+        ' The program unpacks the template archive that lies beside the executable it runs in.
+        Dim archive = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ReSources.Zip")
+        File.Copy(archive, Path.Combine(Application.StartupPath, "ReSources.Zip"), True)
+        Directory.CreateDirectory(Content)
+        Form = New frmCEContentWiz()
+        Form.Show()
+        frmCEContentWiz.SubProjDir = OSDesign
+        frmCEContentWiz.ProjectDir = OSDesign
+        Engine.txtLocation.Text = OSDesign
+        timer.Start()
+    End Sub
+
+    Public Shared ReadOnly Property Engine As frmCEDriverWiz
+        Get
+            Return CEDriverWiz.My.MyProject.Forms.frmCEDriverWiz
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Clicks the menu item. Each dialog it opens takes the next answer: a DialogResult for a
+    ''' message box, a text for an input box, the file names for a file dialog; OK by default.
+    ''' </summary>
+    Public Sub Click(ByVal item As ToolStripMenuItem, ByVal ParamArray answers() As Object)
+        For Each answer In answers
+            Me.answers.Enqueue(answer)
+        Next
+        item.PerformClick()
+    End Sub
+
+    ''' <summary>Makes a content file and returns its full path.</summary>
+    Public Function MakeFile(ByVal name As String, Optional ByVal text As String = "content") As String
+        Dim file = Path.Combine(Content, name)
+        System.IO.File.WriteAllText(file, text)
+        Return file
+    End Function
+
+    ''' <summary>Picks the files through a Get Content menu item.</summary>
+    Public Sub AddFiles(ByVal item As ToolStripMenuItem, ByVal ParamArray names() As String)
+        Click(item, String.Join(" ", names.Select(Function(n) """" & MakeFile(n) & """")))
+    End Sub
+
+    Public Function ComponentFile(ByVal name As String) As String
+        Return Path.Combine(OSDesign, Form.txtProjName.Text, name)
+    End Function
+
+    Private Sub AnswerDialogs(ByVal sender As Object, ByVal e As EventArgs) Handles timer.Tick
+        For Each dialog In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList()
+            Dim controls = AllControls(dialog).ToList()
+            Seen.Add(dialog.Text & ": " & String.Join(" | ", controls.OfType(Of Label)().Select(Function(l) l.Text)))
+            Dim answer = If(answers.Count > 0, answers.Dequeue(), DialogResult.OK)
+            If TypeOf answer Is String Then
+                Dim box As Control = controls.OfType(Of TextBox)().FirstOrDefault()
+                If box Is Nothing Then box = controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle <> ComboBoxStyle.DropDownList)
+                box.Text = answer
+                controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "OK" OrElse b.Text.Replace("&", "") = "Open").PerformClick()
+            Else
+                dialog.DialogResult = answer
+            End If
+        Next
+    End Sub
+
+    Private Shared Function AllControls(ByVal parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(AllControls(c)))
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        timer.Stop()
+        Form.Close()
+        Form.Dispose()
+        Directory.Delete(OSDesign, True)
+    End Sub
+
+End Class
