@@ -30,7 +30,8 @@ Module Localisation
     Public Function FindLocation(ByVal locn As String) As ContentLocations
         ' A slash or a parenthesis marks an old-style display name. Enum member names contain
         ' neither, so they go to the name-matching loop instead. locn must not be Nothing, or
-        ' Contains throws.
+        ' Contains throws. Backslashes count as slashes, as in "ProgramFiles\<Project>".
+        locn = locn.Replace("\", "/")
         If locn.Contains("/") Or locn.Contains("(") Then
             'OK... these are the old-style locations
             If locn = "MinShell Menu (Compact 2013)" Then

@@ -337,7 +337,7 @@ Partial Public Class frmCEContentWiz
             End If
 
 
-        ElseIf (col = filesGridView.Columns("colBIB").Index) Then
+        ElseIf (col = filesGridView.Columns("colBib").Index) Then
             ' Clicked on the BIB column
             Dim filee As String = filesGridView.Rows(row).Cells("colFile").Value
 

@@ -432,13 +432,7 @@ Partial Public Class frmCEContentWiz
 
                 ' This runs whether or not BIB is checked for the row, so a shortcut is listed
                 ' even for content left out of the image.
-                Dim loc As String = Trim(filesGridView.Rows(i).Cells("ShortcutFolder").Value)
-                loc = Localisation.FindLocationStr(loc)
-
-                ' The placeholders typed in the grid are replaced with the real subproject and
-                ' vendor names.
-                loc = loc.Replace(ProjectNameStringInGrid, SubProjName)
-                loc = loc.Replace(VendorNameStringInGrid, Vendor)
+                Dim loc As String = ShortcutLocation(i)
 
                 ' Shortcuts go only in the FILES pass. The .lnk name is the text before the first
                 ' dot, e.g. "my.app.exe" gives "my.lnk".
@@ -462,6 +456,20 @@ Partial Public Class frmCEContentWiz
             sw.Write(header)
         End Using
     End Sub
+
+    ''' <summary>
+    ''' The folder that the row's Shortcut Folder names, or "" for none.
+    ''' </summary>
+    Private Function ShortcutLocation(ByVal i As Integer) As String
+        Dim loc As String = Trim(filesGridView.Rows(i).Cells("ShortcutFolder").Value)
+        loc = Localisation.FindLocationStr(loc)
+
+        ' The placeholders typed in the grid are replaced with the real subproject and
+        ' vendor names.
+        loc = loc.Replace(ProjectNameStringInGrid, SubProjName)
+        loc = loc.Replace(VendorNameStringInGrid, Vendor)
+        Return loc
+    End Function
 
     Private Sub DoReg()
         Dim Content As String
@@ -624,6 +632,9 @@ Partial Public Class frmCEContentWiz
         If ProjectAborted Then Return
         frmCEDriverWiz.DoContentWizProject()
         If frmCEDriverWiz.ProjectAborted Then Return
+        DoShortcuts()
+        DoMinShellEntries()
+        File.AppendAllText(SubProjDir & "\" & SubProjName & "\PostLink.bat", OriginalsPart1 & OriginalsPart2)
         DoBib()
         DoReg()
 

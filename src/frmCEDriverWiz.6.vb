@@ -13,7 +13,7 @@ Partial Public Class frmCEDriverWiz
     ''' returns "" when WINCEROOT is missing or the user cancels either prompt, so callers must
     ''' check for "" before using the result.
     ''' </summary>
-    Private Function Do3rdPartyDir(ByVal VendorName_ProjectName As String) As String
+    Friend Function Do3rdPartyDir(ByVal VendorName_ProjectName As String) As String
 
         If Not Directory.Exists(WINCEROOT) Then
             MessageBox.Show("WINCEROOT: " & WINCEROOT & " Doesn't exist." & vbCrLf & "Aborting action", "CEDriverWiz", MessageBoxButtons.OK, MessageBoxIcon.Error)

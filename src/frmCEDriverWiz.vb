@@ -191,7 +191,7 @@ Partial Public Class frmCEDriverWiz
     ''' The default root ends in the same text as WINCEVER. Change both together, or the root and
     ''' the version name no longer match.
     ''' </summary>
-    Dim WINCEROOT As String = "C:\WINCE600"
+    Friend WINCEROOT As String = "C:\WINCE600"
     Dim WINCEVER As String = "WINCE600"
     Dim ProjectIsOneDeep As Boolean = False
     ''' <summary>

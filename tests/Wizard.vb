@@ -59,6 +59,17 @@ Public Class Wizard
         Click(item, String.Join(" ", names.Select(Function(n) """" & MakeFile(n) & """")))
     End Sub
 
+    ''' <summary>Clicks a grid cell, as the left mouse button does.</summary>
+    Public Sub ClickCell(ByVal row As Integer, ByVal column As String)
+        Dim grid = Form.filesGridView
+        Dim args As New DataGridViewCellMouseEventArgs(grid.Columns(column).Index, row, 1, 1, New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
+        GetType(DataGridView).GetMethod("OnCellMouseUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {args})
+    End Sub
+
+    Public Function Cell(ByVal row As Integer, ByVal column As String) As Object
+        Return Form.filesGridView.Rows(row).Cells(column).Value
+    End Function
+
     Public Function ComponentFile(ByVal name As String) As String
         Return Path.Combine(OSDesign, Form.txtProjName.Text, name)
     End Function
