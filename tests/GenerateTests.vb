@@ -17,8 +17,23 @@ Public Class GenerateTests
             Assert.True(File.Exists(w.ComponentFile("Resources/readme.txt")))
             Dim bib = File.ReadAllText(w.ComponentFile("MyComp.bib"))
             Assert.Matches("MODULES[^;]*;Name[\s\S]*tool\.dll[\s\S]*FILES[\s\S]*readme\.txt", bib)
-            Assert.Contains(";#MyComp", File.ReadAllText(w.ComponentFile("MyComp.reg")))
+            Dim reg = File.ReadAllText(w.ComponentFile("MyComp.reg"))
+            Assert.Contains(";#MyComp", reg)
+            Assert.DoesNotContain("MinShell\Menu", reg)
             Assert.True(w.Form.PlaceDevelopmentComponentInCatalogToolStripMenuItem.Enabled)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ExitOffersToGenerateContentNotYetGenerated()
+        Using w As New Wizard()
+            w.AddFiles(w.Form.DocumentsToolStripMenuItem, "doc.txt")
+            w.Form.txtProjName.Text = "MyComp"
+
+            w.Click(w.Form.ExitToolStripMenuItem, DialogResult.Yes)
+
+            Assert.Contains(w.Seen, Function(s) s.StartsWith("The content files haven't been copied"))
+            Assert.True(File.Exists(w.ComponentFile("MyComp.bib")))
         End Using
     End Sub
 

@@ -22,6 +22,8 @@ Public Class Wizard
         Dim archive = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ReSources.Zip")
         File.Copy(archive, Path.Combine(Application.StartupPath, "ReSources.Zip"), True)
         Directory.CreateDirectory(Content)
+        ' Mono's file dialog falls back to the desktop folder when the one it last used is gone.
+        Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory))
         Form = New frmCEContentWiz()
         Form.Show()
         frmCEContentWiz.SubProjDir = OSDesign
@@ -75,19 +77,19 @@ Public Class Wizard
     End Function
 
     Private Sub AnswerDialogs(ByVal sender As Object, ByVal e As EventArgs) Handles timer.Tick
-        For Each dialog In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList()
-            Dim controls = AllControls(dialog).ToList()
-            Seen.Add(dialog.Text & ": " & String.Join(" | ", controls.OfType(Of Label)().Select(Function(l) l.Text)))
-            Dim answer = If(answers.Count > 0, answers.Dequeue(), DialogResult.OK)
-            If TypeOf answer Is String Then
-                Dim box As Control = controls.OfType(Of TextBox)().FirstOrDefault()
-                If box Is Nothing Then box = controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle <> ComboBoxStyle.DropDownList)
-                box.Text = answer
-                controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "OK" OrElse b.Text.Replace("&", "") = "Open").PerformClick()
-            Else
-                dialog.DialogResult = answer
-            End If
-        Next
+        ' Only the innermost dialog can take an answer.
+        Dim dialog = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal)
+        If dialog Is Nothing Then Return
+        Dim controls = AllControls(dialog).ToList()
+        Dim box As Control = controls.OfType(Of TextBox)().Cast(Of Control)().Concat(controls.OfType(Of ComboBox)().Where(Function(c) c.DropDownStyle <> ComboBoxStyle.DropDownList)).FirstOrDefault()
+        Seen.Add(dialog.Text & ": " & String.Join(" | ", controls.OfType(Of Label)().Select(Function(l) l.Text)))
+        Dim answer = If(answers.Count > 0, answers.Dequeue(), DialogResult.OK)
+        If TypeOf answer Is String Then
+            box.Text = answer
+            controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "OK" OrElse b.Text.Replace("&", "") = "Open").PerformClick()
+        Else
+            dialog.DialogResult = answer
+        End If
     End Sub
 
     Private Shared Function AllControls(ByVal parent As Control) As IEnumerable(Of Control)
