@@ -31,6 +31,8 @@ Public Class GenerateTests
             w.Form.txtProjName.Text = "MyComp"
 
             w.Click(w.Form.ExitToolStripMenuItem, DialogResult.Yes)
+            ' Takes the quit message that Exit posts, which would end the next test's first dialog.
+            Application.DoEvents()
 
             Assert.Contains(w.Seen, Function(s) s.StartsWith("The content files haven't been copied"))
             Assert.True(File.Exists(w.ComponentFile("MyComp.bib")))

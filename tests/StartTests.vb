@@ -4,21 +4,30 @@ Public Class StartTests
     Public Sub StartWithAnOSDesignUnpacksTheTemplates()
         Dim name = "Start" & Guid.NewGuid().ToString("N").Substring(0, 8)
         Dim osDesign = Path.Combine(Path.GetTempPath(), name)
-        Dim templates = Path.Combine(Path.GetTempPath(), name, "ContentWizApp")
+        Dim templates = Path.Combine(osDesign, "ContentWizApp")
         Directory.CreateDirectory(osDesign)
         Dim program = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "CEDriverWiz.exe")
+        Dim running = False
 
-        Using started = Process.Start(New ProcessStartInfo("sh", "-c ""exec mono '" & program & "' " & name & ".pbxml " & osDesign & "/""") With {.UseShellExecute = False})
-            Dim waited = Stopwatch.StartNew()
-            Do Until File.Exists(Path.Combine(templates, "StreamDriver.pbpxml")) OrElse waited.Elapsed.TotalSeconds > 60 OrElse started.HasExited
-                Threading.Thread.Sleep(200)
-            Loop
-            Assert.False(started.HasExited)
-            started.Kill()
-        End Using
+        ' The X server now and then refuses a new client at once; such a start is tried again.
+        For attempt = 1 To 3
+            Using started = Process.Start(New ProcessStartInfo("sh", "-c ""exec mono '" & program & "' " & name & ".pbxml " & osDesign & "/""") With {.UseShellExecute = False})
+                Dim waited = Stopwatch.StartNew()
+                Do Until File.Exists(Path.Combine(templates, "StreamDriver.pbpxml")) OrElse waited.Elapsed.TotalSeconds > 60 OrElse started.HasExited
+                    Threading.Thread.Sleep(200)
+                Loop
+                running = Not started.HasExited
+                If running Then
+                    started.Kill()
+                    started.WaitForExit()
+                    Exit For
+                End If
+            End Using
+        Next
 
+        Assert.True(running)
         Assert.True(File.Exists(Path.Combine(templates, "StreamDriver.pbcxml")))
-        Directory.Delete(Path.Combine(Path.GetTempPath(), name), True)
+        Directory.Delete(osDesign, True)
     End Sub
 
 End Class

@@ -77,13 +77,15 @@ Public Class Wizard
     End Function
 
     Private Sub AnswerDialogs(ByVal sender As Object, ByVal e As EventArgs) Handles timer.Tick
-        ' Only the innermost dialog can take an answer.
-        Dim dialog = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal)
+        ' Only the innermost dialog can take an answer. One that asks for a text waits for its
+        ' answer; any other takes the next DialogResult, or OK.
+        Dim dialog = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
         If dialog Is Nothing Then Return
         Dim controls = AllControls(dialog).ToList()
-        Dim box As Control = controls.OfType(Of TextBox)().Cast(Of Control)().Concat(controls.OfType(Of ComboBox)().Where(Function(c) c.DropDownStyle <> ComboBoxStyle.DropDownList)).FirstOrDefault()
+        Dim box As Control = controls.OfType(Of TextBox)().Where(Function(t) Not t.ReadOnly).Cast(Of Control)().Concat(controls.OfType(Of ComboBox)().Where(Function(c) c.DropDownStyle <> ComboBoxStyle.DropDownList)).FirstOrDefault()
+        If box IsNot Nothing AndAlso answers.Count = 0 Then Return
         Seen.Add(dialog.Text & ": " & String.Join(" | ", controls.OfType(Of Label)().Select(Function(l) l.Text)))
-        Dim answer = If(answers.Count > 0, answers.Dequeue(), DialogResult.OK)
+        Dim answer = If(answers.Count > 0 AndAlso (box IsNot Nothing OrElse TypeOf answers.Peek() IsNot String), answers.Dequeue(), DialogResult.OK)
         If TypeOf answer Is String Then
             box.Text = answer
             controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "OK" OrElse b.Text.Replace("&", "") = "Open").PerformClick()
