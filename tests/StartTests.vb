@@ -8,6 +8,9 @@ Public Class StartTests
         Directory.CreateDirectory(osDesign)
         Dim program = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "CEDriverWiz.exe")
         Dim running = False
+        ' This process opens its X connection first: one opened just after the started program
+        ' was killed has been seen refused, and every window test in the process would then fail.
+        Call New Form().Dispose()
 
         ' The X server now and then refuses a new client at once; such a start is tried again.
         For attempt = 1 To 3
