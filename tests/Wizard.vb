@@ -50,9 +50,9 @@ Public Class Wizard
     End Sub
 
     ''' <summary>Makes a content file and returns its full path.</summary>
-    Public Function MakeFile(ByVal name As String, Optional ByVal text As String = "content") As String
+    Private Function MakeFile(ByVal name As String) As String
         Dim file = Path.Combine(Content, name)
-        System.IO.File.WriteAllText(file, text)
+        System.IO.File.WriteAllText(file, "content")
         Return file
     End Function
 
