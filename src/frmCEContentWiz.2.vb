@@ -724,6 +724,7 @@ Partial Public Class frmCEContentWiz
             row.Cells("ShortcutFolder").Value = "None"
             row.Cells("Flags").Value = ""
         Next
+        filesGridView.RefreshEdit()
     End Sub
 
     Private Sub ClearToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearToolStripMenuItem.Click

@@ -133,6 +133,7 @@ Partial Public Class frmCEContentWiz
                     Next
             End Select
         Next
+        filesGridView.RefreshEdit()
     End Sub
 
 End Class

@@ -6,6 +6,7 @@ Public Class WorkspaceTests
             w.AddFiles(w.Form.ModulesToolStripMenuItem, "drv.dll")
             w.AddFiles(w.Form.DocumentsToolStripMenuItem, "doc.txt", "help.txt")
             w.ClickCell(0, "K")
+            w.Form.filesGridView.Rows(0).Cells("ShortcutFolder").Value = "ProgramFiles\<Project>"
             w.Form.filesGridView.Rows(1).Cells("ShortcutFolder").Value = "Desktop"
             w.Form.filesGridView.Rows(2).Cells("UseOriginal").Value = True
             w.Click(w.Form.NameToolStripMenuItem1, "MyComp")
@@ -20,6 +21,8 @@ Public Class WorkspaceTests
             w.Click(w.Form.NewWorkspaceToolStripMenuItem)
             w.Click(w.Form.LoadToolStripMenuItem, Path.Combine(w.OSDesign, "MyComp.workspace"))
             Assert.Equal("K", w.Cell(0, "Flags"))
+            ' Leaving the first row's cell must keep what was loaded into it.
+            w.Form.filesGridView.CurrentCell = w.Form.filesGridView.Rows(1).Cells("colFile")
             w.Click(w.Form.GenerateToolStripMenuItem, DialogResult.OK)
 
             Assert.Equal(generated, names.Select(Function(n) File.ReadAllText(w.ComponentFile(n))))
