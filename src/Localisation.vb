@@ -88,6 +88,8 @@ Module Localisation
                 res = "MinShell Menu Compact (2013)"
             Case ContentLocations.Windows
                 res = "\Windows"
+            Case ContentLocations.Windows_Programs
+                res = "\Windows\LOC_PROGRAMS_DIR"
             Case ContentLocations.Desktop
                 res = "\Windows\LOC_DESKTOP_DIR"
             Case ContentLocations.Startup
@@ -128,8 +130,7 @@ Module Localisation
                 res = "\Windows\LOC_PROGRAMS_DIR\<Vendor>\<Project>"
             Case ContentLocations.Games
                 res = "\Windows\Games"
-            ' Any member without its own case, and any integer outside the enum, gives an empty
-            ' string, the same as None.
+            ' Any integer outside the enum gives an empty string, the same as None.
             Case Else
                 res = ""
         End Select
@@ -181,7 +182,7 @@ Module Localisation
         ElseIf arch = "Programs" Then
             foldername = "\Windows\LOC_PROGRAMS_DIR"
         ElseIf arch = "StartMenu" Then
-            foldername = "\Windows\LOC_DESKTOP_DIR"
+            foldername = "\Windows\Start Menu"
         ElseIf foldername.Contains("\Program Files") Then
             foldername = foldername.Replace("\Program Files", "\LOC_PROGRAMFILES_DIR")
         End If

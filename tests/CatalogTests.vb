@@ -4,9 +4,15 @@ Public Class CatalogTests
     <InlineData("StartMenu/Programs/<Vendor>", "\Windows\LOC_PROGRAMS_DIR\<Vendor>")>
     <InlineData("ProgramFiles\<Vendor>\<Project>", "\LOC_PROGRAMFILES_DIR\<Vendor>\<Project>")>
     <InlineData("MyDocuments", "\LOC_MYDOCUMENTS_DIR")>
+    <InlineData("Windows_Programs", "\Windows\LOC_PROGRAMS_DIR")>
     <InlineData("None", "")>
     Public Sub EachShortcutFolderStyleGivesItsLocation(ByVal folder As String, ByVal location As String)
         Assert.Equal(location, Localisation.FindLocationStr(folder))
+    End Sub
+
+    <Fact>
+    Public Sub TheBareStartMenuNameGivesTheStartMenuFolder()
+        Assert.Equal("\Windows\Start Menu", Localisation.LocaliseOld("StartMenu"))
     End Sub
 
     <Fact>
