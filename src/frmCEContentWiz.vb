@@ -565,7 +565,7 @@ Partial Public Class frmCEContentWiz
                         filePath = Trim(filesGridView.Rows(i).Cells("Path").Value)
 
                         If filenm <> "" And filePath <> "" And SubProjDir <> "" And ResourcesDir <> "" Then
-                            If Not filenm.ToLower.Contains(".reg") Then
+                            If Not filenm.ToLower.EndsWith(".reg") Then
                                 ' Reads the edited value, so a checkbox click that has not been
                                 ' committed yet still counts.
                                 useOrig = filesGridView.Rows(i).Cells("UseOriginal").GetEditedFormattedValue(i, DataGridViewDataErrorContexts.Display)

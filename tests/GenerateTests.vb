@@ -4,7 +4,7 @@ Public Class GenerateTests
     Public Sub GenerateWritesTheComponentIntoTheOSDesign()
         Using w As New Wizard()
             w.AddFiles(w.Form.ModulesToolStripMenuItem, "tool.dll")
-            w.AddFiles(w.Form.DocumentsToolStripMenuItem, "readme.txt")
+            w.AddFiles(w.Form.DocumentsToolStripMenuItem, "readme.txt", "map.region.txt")
             w.Form.txtProjName.Text = "MyComp"
 
             w.Click(w.Form.GenerateToolStripMenuItem)
@@ -15,6 +15,7 @@ Public Class GenerateTests
             Assert.True(File.Exists(w.ComponentFile("PostLink.bat")))
             Assert.True(File.Exists(w.ComponentFile("Resources/tool.dll")))
             Assert.True(File.Exists(w.ComponentFile("Resources/readme.txt")))
+            Assert.True(File.Exists(w.ComponentFile("Resources/map.region.txt")))
             Dim bib = File.ReadAllText(w.ComponentFile("MyComp.bib"))
             Assert.Matches("MODULES[^;]*;Name[\s\S]*tool\.dll[\s\S]*FILES[\s\S]*readme\.txt", bib)
             Dim reg = File.ReadAllText(w.ComponentFile("MyComp.reg"))
