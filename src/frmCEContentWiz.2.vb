@@ -546,7 +546,7 @@ Partial Public Class frmCEContentWiz
                     filesGridView.SelectedCells(0).Selected = False
                 Next
                 For i As Integer = 0 To filesGridView.SelectedRows.Count - 1
-                    filesGridView.Rows(filesGridView.SelectedRows(i).Index).Selected = False
+                    filesGridView.SelectedRows(0).Selected = False
                 Next
                 filesGridView.Rows(index - 1).Selected = True
             Case "D"c, "d"c
@@ -571,7 +571,7 @@ Partial Public Class frmCEContentWiz
                     filesGridView.SelectedCells(0).Selected = False
                 Next
                 For i As Integer = 0 To filesGridView.SelectedRows.Count - 1
-                    filesGridView.Rows(filesGridView.SelectedRows(i).Index).Selected = False
+                    filesGridView.SelectedRows(0).Selected = False
                 Next
                 filesGridView.Rows(index + 1).Selected = True
 
@@ -638,9 +638,9 @@ Partial Public Class frmCEContentWiz
         End If
 
 
-        ' InputBox returns an empty string on Cancel, so cancelling clears the chosen field
-        ' instead of keeping it.
+        ' InputBox returns an empty string on Cancel, which keeps the chosen field as it is.
         val = InputBox("Enter a value for the " + title, title, val)
+        If val = "" Then Return
 
         If (sender Is NameToolStripMenuItem1) Then
             ' Setting the text raises txtProjName_TextChanged, which revalidates the name and
@@ -657,7 +657,7 @@ Partial Public Class frmCEContentWiz
 
 
 
-        ' Every edit, including a cancelled input, is pushed to frmCEDriverWiz.
+        ' Every edit is pushed to frmCEDriverWiz.
         writeMetadata()
 
     End Sub

@@ -75,6 +75,7 @@ Public Class ContentTests
             w.AddFiles(w.Form.DocumentsToolStripMenuItem, "doc.txt")
             w.Click(w.Form.NameToolStripMenuItem1, "MyComp")
             w.Click(w.Form.VendorToolStripMenuItem1, "Acme")
+            w.Click(w.Form.VendorToolStripMenuItem1, DialogResult.Cancel)
             w.Click(w.Form.DescriptionToolStripMenuItem1, "Adds the docs")
             w.Click(w.Form.CommentToolStripMenuItem, "First cut")
             w.Click(w.Form.ToolStripMenuItem5)
