@@ -101,8 +101,9 @@ Partial Public Class frmCEDriverWiz
         Dim variableName As String = "PBWORKSPACE"
         Dim values As System.Collections.IDictionary = Environment.GetEnvironmentVariables()
 
-        ' PBWORKSPACE must be set. Otherwise currentValue is Nothing and Split throws.
+        ' Without PBWORKSPACE the location is empty and the project name stays the default.
         currentValue = CStr(values.Item(variableName))
+        If currentValue Is Nothing Then currentValue = ""
 
         Dim ss() As String = currentValue.Split("\")
         Dim TempName As String = ss(ss.Length - 1)
@@ -119,10 +120,10 @@ Partial Public Class frmCEDriverWiz
         ' leaves "C:\WINCE700\OSDesigns\MyOS".
         txtLocation.Text = currentValue.Replace("\" + ss(ss.Length - 1), "")
 
-        ' _WINCEROOT must be set, or Contains throws. Unlike Init, any root that contains
-        ' "WINCE600" anywhere selects CE6.
+        ' Unlike Init, any root that contains "WINCE600" anywhere selects CE6. Without
+        ' _WINCEROOT, WEC7 is selected.
         WINCEROOT = Environment.GetEnvironmentVariable("_WINCEROOT")
-        If WINCEROOT.Contains("WINCE600") Then
+        If WINCEROOT IsNot Nothing AndAlso WINCEROOT.Contains("WINCE600") Then
             radCE6.Checked = True
             WEC7 = False
         Else
@@ -163,12 +164,13 @@ Partial Public Class frmCEDriverWiz
                         If sLine.Substring(1, 1) = "/" Then
                             S = sLine.Substring(2, FoundAt - 2)
                             ' A closing tag must match the innermost open tag. A closing tag with
-                            ' nothing open makes Peek throw InvalidOperationException.
-                            s2 = OptionsStore.Peek()
+                            ' nothing open expects an empty tag, so it is a mismatch too.
+                            s2 = If(OptionsStore.Count > 0, OptionsStore.Peek(), "")
                             If Not S = s2 Then
                                 MsgBox("Tag error. 'streamdriver.cpp' Line: " + linenumber.ToString + "  Got " + S + "  Expected " + s2)
                                 ' On a mismatch the whole Sub returns, so no segments are
                                 ' registered, not even the fixed ones below.
+                                FILEREADER.Close()
                                 Exit Sub
                             Else
 
@@ -324,12 +326,13 @@ Partial Public Class frmCEDriverWiz
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Button3 stays disabled whenever the designer hides it. It is read before the form is
+        ' hidden, as the controls of a hidden form read as hidden.
+        Button3.Enabled = Button3.Visible
         Me.Visible = False
 
         Text = My.Application.Info.Title
         SetZipPwd()
-        ' Button3 stays disabled whenever the designer hides it.
-        Button3.Enabled = Button3.Visible
 
         Dim cmds() As String = Environment.GetCommandLineArgs
         ' A command-line argument takes the Init path. Without one, the workspace comes from

@@ -666,8 +666,8 @@ Partial Public Class frmCEDriverWiz
             Return
         End If
 
-        ' Any old archive is removed before zipping. Failures in the delete and in the zip are
-        ' both ignored.
+        ' Any old archive is removed before zipping. A failed delete is ignored; a failed zip
+        ' is reported.
         If My.Computer.FileSystem.FileExists(strDestFolderPath) Then
             Try
                 My.Computer.FileSystem.DeleteFile(strDestFolderPath)
@@ -679,7 +679,8 @@ Partial Public Class frmCEDriverWiz
 
         Try
             ZipUp(strSrcFolderPath, strDestFolderPath)
-        Catch
+        Catch ex As Exception
+            MsgBox("Zip failed: " + ex.Message)
         End Try
 
     End Sub
@@ -747,11 +748,10 @@ Partial Public Class frmCEDriverWiz
 
 
         frmCEContentWiz.SubProjDir = txtLocation.Text
-        My.Forms.frmCEContentWiz.Show()
 
         My.Forms.frmCEContentWiz.BringToFront()
 
-        My.Forms.frmCEContentWiz.ShowDialog(My.Forms.frmCEContentWiz)
+        My.Forms.frmCEContentWiz.ShowDialog()
 
         PopProject()
         Me.Show()

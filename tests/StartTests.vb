@@ -33,4 +33,27 @@ Public Class StartTests
         Directory.Delete(osDesign, True)
     End Sub
 
+    <Fact>
+    Public Sub StartWithoutAnOSDesignOrEnvironmentTakesTheDefaults()
+        Using w As New Wizard()
+            Environment.SetEnvironmentVariable("PBWORKSPACE", Nothing)
+            Environment.SetEnvironmentVariable("_WINCEROOT", Nothing)
+            Wizard.Engine.txtProject.Text = ""
+            Wizard.Engine.EnvInit()
+            Assert.Equal("Test", Wizard.Engine.txtProject.Text)
+            Assert.True(Wizard.Engine.radC7.Checked)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheEngineOpensTheContentWindowModally()
+        Using w As New Wizard()
+            w.Click(Wizard.Engine.cmdFileWiz, DialogResult.Cancel)
+            Wizard.Engine.Timer2.Stop()
+            Wizard.Engine.Hide()
+            Assert.Contains(w.Seen, Function(s) s.StartsWith("CEComponentWiz"))
+            Assert.True(Wizard.Engine.Button3.Enabled)
+        End Using
+    End Sub
+
 End Class

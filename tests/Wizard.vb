@@ -39,14 +39,19 @@ Public Class Wizard
     End Property
 
     ''' <summary>
-    ''' Clicks the menu item. Each dialog it opens takes the next answer: a DialogResult for a
+    ''' Clicks the menu item or button. Each dialog it opens takes the next answer: a DialogResult for a
     ''' message box, a text for an input box, the file names for a file dialog; OK by default.
     ''' </summary>
-    Public Sub Click(ByVal item As ToolStripMenuItem, ByVal ParamArray answers() As Object)
+    Public Sub Click(ByVal item As Object, ByVal ParamArray answers() As Object)
         For Each answer In answers
             Me.answers.Enqueue(answer)
         Next
-        item.PerformClick()
+        If TypeOf item Is Button Then
+            ' A hidden form's button takes no PerformClick; OnClick is what a user's click runs.
+            GetType(Button).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(item, {EventArgs.Empty})
+        Else
+            item.PerformClick()
+        End If
     End Sub
 
     ''' <summary>Makes a content file and returns its full path.</summary>
