@@ -663,7 +663,8 @@ Partial Public Class frmCEContentWiz
     End Sub
 
     Private Sub writeMetadata()
-
+        ' Only a valid name reaches the engine, which clears Temp\<name>: for "" the temp folder itself.
+        If Not IsNameValid() Then Return
         ' Prefix is reset to "XXX" on every write.
         frmCEDriverWiz.Project.Prefix = "XXX"
         ' The name is copied into frmCEDriverWiz.txtProject before SetZipPwd and GetSources are

@@ -200,8 +200,9 @@ Partial Public Class frmCEContentWiz
                                       "The content files haven't been copied to the project.", _
                                       MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
             ' Yes generates and then exits, No exits without generating, and Cancel keeps the
-            ' wizard open.
+            ' wizard open. Yes with an invalid name keeps it open too, the name marked.
             If choice = DialogResult.Yes Then
+                If Not IsNameValid() Then Exit Sub
                 GenerateToolStripMenuItem_Click(sender, e)
             ElseIf choice = DialogResult.No Then
                 cancel = True

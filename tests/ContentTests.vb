@@ -73,8 +73,12 @@ Public Class ContentTests
     Public Sub DetailsAndOSVersionReachTheGeneratedFiles()
         Using w As New Wizard()
             w.AddFiles(w.Form.DocumentsToolStripMenuItem, "doc.txt")
-            w.Click(w.Form.NameToolStripMenuItem1, "MyComp")
+            ' With an emptied name the details wait for a valid one, and the temp folder, where
+            ' the content file lies, keeps its files.
+            w.Form.txtProjName.Text = ""
             w.Click(w.Form.VendorToolStripMenuItem1, "Acme")
+            Assert.True(File.Exists(Path.Combine(w.Content, "doc.txt")))
+            w.Click(w.Form.NameToolStripMenuItem1, "MyComp")
             w.Click(w.Form.VendorToolStripMenuItem1, DialogResult.Cancel)
             w.Click(w.Form.DescriptionToolStripMenuItem1, "Adds the docs")
             w.Click(w.Form.CommentToolStripMenuItem, "First cut")

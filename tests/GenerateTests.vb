@@ -29,8 +29,14 @@ Public Class GenerateTests
     Public Sub ExitOffersToGenerateContentNotYetGenerated()
         Using w As New Wizard()
             w.AddFiles(w.Form.DocumentsToolStripMenuItem, "doc.txt")
-            w.Form.txtProjName.Text = "MyComp"
+            ' Yes with an invalid name generates nothing and keeps the window and the OS design.
+            w.Form.txtProjName.Text = ""
+            w.Click(w.Form.ExitToolStripMenuItem, DialogResult.Yes)
+            Application.DoEvents()
+            Assert.True(w.Form.Visible)
+            Assert.True(File.Exists(Path.Combine(w.Content, "doc.txt")))
 
+            w.Form.txtProjName.Text = "MyComp"
             w.Click(w.Form.ExitToolStripMenuItem, DialogResult.Yes)
             ' Takes the quit message that Exit posts, which would end the next test's first dialog.
             Application.DoEvents()
