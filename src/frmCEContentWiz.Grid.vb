@@ -14,9 +14,7 @@ Partial Public Class frmCEContentWiz
 
         ' Handles right click for context menu!
         If (e.Button = MouseButtons.Right) Then
-            Dim clickCol As Integer = e.ColumnIndex
-            Dim clickRow As Integer = e.RowIndex
-            editThisRow = clickRow
+            editThisRow = e.RowIndex
             ContextMenuStrip1.Show(ContextMenuStrip1_Location)
             Return
 
@@ -103,7 +101,7 @@ Partial Public Class frmCEContentWiz
                     Case ShortcutFolder.Index
 
 
-                    Case firstFlagCheckIndex
+                    Case K.ColumnIndex
 
                         If IsNothing(filesGridView.Rows(row).Cells("Type").Value) Then
                             filesGridView.CancelEdit()
@@ -121,7 +119,7 @@ Partial Public Class frmCEContentWiz
                             Z.Value = False
                         End If
 
-                    Case firstFlagCheckIndex + 1 ' 1
+                    Case Q.ColumnIndex
                         If IsNothing(filesGridView.Rows(row).Cells("Type").Value) Then
                             filesGridView.CancelEdit()
                             Return
@@ -137,7 +135,7 @@ Partial Public Class frmCEContentWiz
                             Z.Value = False
                         End If
 
-                    Case firstFlagCheckIndex + 2  '2
+                    Case Z.ColumnIndex
                         If IsNothing(filesGridView.Rows(row).Cells("Type").Value) Then
                             filesGridView.CancelEdit()
                             Return
@@ -154,13 +152,13 @@ Partial Public Class frmCEContentWiz
                             C.Value = False
                         End If
 
-                    Case firstFlagCheckIndex + 3
+                    Case S.ColumnIndex
                         S.Value = Not S.Value
 
-                    Case firstFlagCheckIndex + 4
+                    Case H.ColumnIndex
                         H.Value = Not H.Value
 
-                    Case firstFlagCheckIndex + 5
+                    Case C.ColumnIndex
                         C.Value = Not C.Value
                         If (C.Value = True) Then
                             U.Value = False
@@ -168,14 +166,14 @@ Partial Public Class frmCEContentWiz
                             Z.Value = False
                         End If
 
-                    Case firstFlagCheckIndex + 6
+                    Case U.ColumnIndex
                         U.Value = Not U.Value
                         If (U.Value = True) Then
                             C.Value = False
                             R.Value = False
                         End If
 
-                    Case firstFlagCheckIndex + 7
+                    Case R.ColumnIndex
                         If IsNothing(filesGridView.Rows(row).Cells("Type").Value) Then
                             filesGridView.CancelEdit()
                             Return
@@ -192,7 +190,7 @@ Partial Public Class frmCEContentWiz
                         End If
 
 
-                    Case firstFlagCheckIndex + 8
+                    Case D.ColumnIndex
                         If IsNothing(filesGridView.Rows(row).Cells("Type").Value) Then
                             filesGridView.CancelEdit()
                             Return
@@ -204,7 +202,7 @@ Partial Public Class frmCEContentWiz
                         End If
                         D.Value = Not D.Value
 
-                    Case firstFlagCheckIndex + 9
+                    Case N.ColumnIndex
                         If IsNothing(filesGridView.Rows(row).Cells("Type").Value) Then
                             filesGridView.CancelEdit()
                             Return
@@ -216,10 +214,7 @@ Partial Public Class frmCEContentWiz
                         End If
                         N.Value = Not N.Value
 
-                    ' X's case is firstFlagCheckIndex plus MemoryFlagsWidth. Select Case runs only
-                    ' the first matching case, so MemoryFlagsWidth must not equal any offset from
-                    ' 0 to 9, or X can never be toggled.
-                    Case firstFlagCheckIndex + MemoryFlagsWidth
+                    Case X.ColumnIndex
                         If IsNothing(filesGridView.Rows(row).Cells("Type").Value) Then
                             filesGridView.CancelEdit()
                             Return
@@ -256,79 +251,79 @@ Partial Public Class frmCEContentWiz
             ' .reg row ignores them.
             If (chk3.Value Or file.Extension.ToLower() <> ".reg") Then
 
-                Dim ServerStartup As DataGridViewCheckBoxCell = filesGridView.Rows(row).Cells("ShortCutStartup")
+                Dim Startup As DataGridViewCheckBoxCell = filesGridView.Rows(row).Cells("ShortCutStartup")
                 Dim StartMenu As DataGridViewCheckBoxCell = filesGridView.Rows(row).Cells("ShortcutStartMenu")
                 Dim MyDocuments As DataGridViewCheckBoxCell = filesGridView.Rows(row).Cells("ShortcutMyDocuments")
                 Dim ProgramFiles As DataGridViewCheckBoxCell = filesGridView.Rows(row).Cells("ShortcutProgramFiles")
-                Dim Project As DataGridViewCheckBoxCell = filesGridView.Rows(row).Cells("ShortcutWindows")
-                Dim ServerRoot As DataGridViewCheckBoxCell = filesGridView.Rows(row).Cells("ShortcutProject")
+                Dim Windows As DataGridViewCheckBoxCell = filesGridView.Rows(row).Cells("ShortcutWindows")
+                Dim ProjectFolder As DataGridViewCheckBoxCell = filesGridView.Rows(row).Cells("ShortcutProject")
                 Dim shortcutPath As String = ""
 
                 ' Do a radio button check.
-                If (col = firstShortcutCheckIndex) Then
-                    ServerStartup.Value = Not ServerStartup.Value
+                If (col = Startup.ColumnIndex) Then
+                    Startup.Value = Not Startup.Value
                     MyDocuments.Value = False
                     StartMenu.Value = False
                     ProgramFiles.Value = False
-                    Project.Value = False
-                    ServerRoot.Value = False
-                    If (ServerStartup.Value = True) Then
+                    Windows.Value = False
+                    ProjectFolder.Value = False
+                    If (Startup.Value = True) Then
                         shortcutPath = "\Windows\Startup"
                     End If
 
-                ElseIf (col = firstShortcutCheckIndex + 1) Then
-                    ServerStartup.Value = False
+                ElseIf (col = StartMenu.ColumnIndex) Then
+                    Startup.Value = False
                     MyDocuments.Value = False
                     StartMenu.Value = Not StartMenu.Value
                     ProgramFiles.Value = False
-                    Project.Value = False
-                    ServerRoot.Value = False
+                    Windows.Value = False
+                    ProjectFolder.Value = False
 
                     If (StartMenu.Value = True) Then
                         shortcutPath = "\Windows\Programs"
                     End If
 
-                ElseIf (col = firstShortcutCheckIndex + 2) Then
-                    ServerStartup.Value = False
+                ElseIf (col = ProgramFiles.ColumnIndex) Then
+                    Startup.Value = False
                     MyDocuments.Value = False
                     StartMenu.Value = False
                     ProgramFiles.Value = Not ProgramFiles.Value
-                    Project.Value = False
-                    ServerRoot.Value = False
+                    Windows.Value = False
+                    ProjectFolder.Value = False
                     If (ProgramFiles.Value = True) Then
                         shortcutPath = "\Program Files"
                     End If
 
-                ElseIf (col = firstShortcutCheckIndex + 3) Then
-                    ServerStartup.Value = False
+                ElseIf (col = MyDocuments.ColumnIndex) Then
+                    Startup.Value = False
                     MyDocuments.Value = Not MyDocuments.Value
                     StartMenu.Value = False
                     ProgramFiles.Value = False
-                    Project.Value = False
-                    ServerRoot.Value = False
+                    Windows.Value = False
+                    ProjectFolder.Value = False
                     If (MyDocuments.Value = True) Then
                         shortcutPath = "\My Documents"
                     End If
 
-                ElseIf (col = firstShortcutCheckIndex + 4) Then
-                    ServerStartup.Value = False
+                ElseIf (col = Windows.ColumnIndex) Then
+                    Startup.Value = False
                     MyDocuments.Value = False
                     StartMenu.Value = False
                     ProgramFiles.Value = False
-                    Project.Value = Not Project.Value
-                    ServerRoot.Value = False
-                    If (Project.Value = True) Then
+                    Windows.Value = Not Windows.Value
+                    ProjectFolder.Value = False
+                    If (Windows.Value = True) Then
                         shortcutPath = "\Windows\Desktop"
                     End If
 
-                ElseIf (col = firstShortcutCheckIndex + 5) Then
-                    ServerStartup.Value = False
+                ElseIf (col = ProjectFolder.ColumnIndex) Then
+                    Startup.Value = False
                     MyDocuments.Value = False
                     StartMenu.Value = False
                     ProgramFiles.Value = False
-                    Project.Value = False
-                    ServerRoot.Value = Not ServerRoot.Value
-                    If (ServerRoot.Value = True) Then
+                    Windows.Value = False
+                    ProjectFolder.Value = Not ProjectFolder.Value
+                    If (ProjectFolder.Value = True) Then
                         shortcutPath = "\Program Files\<Project>"
                     End If
                 End If
