@@ -68,8 +68,6 @@ Partial Public Class frmCEDriverWiz
             ' example, "C:\A\B\B\C" becomes "C:\A\B\B". Paths with fewer than two segments are
             ' left as they are.
             Dim Locs() As Object = txtLocation.Text.Split("\")
-            Dim t As String
-            t = txtLocation.Text
 
             ' See if there are two in a row
             Dim Found As Boolean = False
@@ -174,7 +172,7 @@ Partial Public Class frmCEDriverWiz
                                 Exit Sub
                             Else
 
-                                s2 = OptionsStore.Pop()
+                                OptionsStore.Pop()
                                 OptionsFinalStore.Push(S)
 
                             End If
@@ -343,8 +341,6 @@ Partial Public Class frmCEDriverWiz
             EnvInit()
         End If
 
-        Dim get_all_options_xml As Integer = 2
-
         Me.Hide()
 
         chkProfesional.Checked = True
@@ -373,16 +369,11 @@ Partial Public Class frmCEDriverWiz
             Return FindControl("TESTPOWERIOCTLSAPP_PROJ")
         End If
 
-        Dim nid As Integer = 0
-
-        Dim cntrls As String = "" 'Loop to List all controls looking for this one
         Dim retControl As System.Windows.Forms.Control = Nothing
 
         For Each tmp As System.Windows.Forms.Control In Me.Controls
             'Initial search just for checkboxes
             If TypeOf tmp Is System.Windows.Forms.CheckBox Or TypeOf tmp Is System.Windows.Forms.RadioButton Then
-                nid += 1
-                cntrls += tmp.Name + vbNewLine
                 If Not tmp.Tag Is Nothing Then
                     ' Tags must be strings. DirectCast throws for any other type, and it sits
                     ' outside the Try.
@@ -407,8 +398,6 @@ Partial Public Class frmCEDriverWiz
             For Each tmp As System.Windows.Forms.Control In GroupBoxIOCTLS.Controls
                 'Initial search just for checkboxes
                 If TypeOf tmp Is System.Windows.Forms.CheckBox Or TypeOf tmp Is System.Windows.Forms.RadioButton Then
-                    nid += 1
-                    cntrls += tmp.Name + vbNewLine
                     If Not tmp.Tag Is Nothing Then
                         Dim TagStr As String = DirectCast(tmp.Tag, String)
                         If TagStr.ToUpper = FindTag.ToUpper Then
@@ -434,8 +423,6 @@ Partial Public Class frmCEDriverWiz
             For Each tmp As System.Windows.Forms.Control In GroupBoxDriverMSGS.Controls
                 'Initial search just for checkboxes
                 If TypeOf tmp Is System.Windows.Forms.CheckBox Or TypeOf tmp Is System.Windows.Forms.RadioButton Then
-                    nid += 1
-                    cntrls += tmp.Name + vbNewLine
                     If Not tmp.Tag Is Nothing Then
                         Dim TagStr As String = DirectCast(tmp.Tag, String)
                         If TagStr.ToUpper = FindTag.ToUpper Then
@@ -462,8 +449,6 @@ Partial Public Class frmCEDriverWiz
             For Each tmp As System.Windows.Forms.Control In GroupBoxAppMSGS.Controls
                 'Initial search just for checkboxes
                 If TypeOf tmp Is System.Windows.Forms.CheckBox Or TypeOf tmp Is System.Windows.Forms.RadioButton Then
-                    nid += 1
-                    cntrls += tmp.Name + vbNewLine
                     If Not tmp.Tag Is Nothing Then
                         Dim TagStr As String = DirectCast(tmp.Tag, String)
                         If TagStr.ToUpper = FindTag.ToUpper Then
@@ -488,8 +473,6 @@ Partial Public Class frmCEDriverWiz
             For Each tmp As System.Windows.Forms.Control In TableLayoutPanel1.Controls
                 'Initial search just for checkboxes
                 If TypeOf tmp Is System.Windows.Forms.CheckBox Or TypeOf tmp Is System.Windows.Forms.RadioButton Then
-                    nid += 1
-                    cntrls += tmp.Name + vbNewLine
                     If Not tmp.Tag Is Nothing Then
                         Dim TagStr As String = DirectCast(tmp.Tag, String)
                         If TagStr.ToUpper = FindTag.ToUpper Then
@@ -515,8 +498,6 @@ Partial Public Class frmCEDriverWiz
             For Each tmp As System.Windows.Forms.Control In KernelUserModeGroupBox.Controls
                 'Initial search just for checkboxes
                 If TypeOf tmp Is System.Windows.Forms.CheckBox Or TypeOf tmp Is System.Windows.Forms.RadioButton Then
-                    nid += 1
-                    cntrls += tmp.Name + vbNewLine
                     If Not tmp.Tag Is Nothing Then
                         Dim TagStr As String = DirectCast(tmp.Tag, String)
                         If TagStr.ToUpper = FindTag.ToUpper Then
