@@ -225,7 +225,7 @@ Partial Public Class frmCEContentWiz
     End Sub
 
     Private Sub CheckFilenamesForSpaces()
-        Dim row As Integer, chars As Integer
+        Dim row As Integer, col As Integer
         Dim filenm As String, filePath As String
         Dim duplicateList As New List(Of String)
         Dim issues As Boolean
@@ -248,20 +248,20 @@ Partial Public Class frmCEContentWiz
 
                     If filenm.Contains(" ") Then
                         filesGridView.Rows(row).Tag = False
-                        For chars = 0 To filesGridView.Columns.Count - 1
-                            filesGridView.Rows(row).Cells(chars).Style.BackColor = Color.Pink
+                        For col = 0 To filesGridView.Columns.Count - 1
+                            filesGridView.Rows(row).Cells(col).Style.BackColor = Color.Pink
                         Next
                     End If
                 Else
                     filesGridView.Rows(row).Tag = False
-                    For chars = 0 To filesGridView.Columns.Count - 1
-                        filesGridView.Rows(row).Cells(chars).Style.BackColor = Color.Violet
+                    For col = 0 To filesGridView.Columns.Count - 1
+                        filesGridView.Rows(row).Cells(col).Style.BackColor = Color.Violet
                     Next
                 End If
             Else
-                For chars = 0 To filesGridView.Columns.Count - 1
-                    filesGridView.Rows(row).Cells(chars).Style.BackColor = Color.Crimson
-                Next chars
+                For col = 0 To filesGridView.Columns.Count - 1
+                    filesGridView.Rows(row).Cells(col).Style.BackColor = Color.Crimson
+                Next col
                 filesGridView.Rows(row).Tag = False
             End If
 
@@ -273,8 +273,8 @@ Partial Public Class frmCEContentWiz
                         If Not File.Exists(filePath) Then
 
                             filesGridView.Rows(row).Tag = False
-                            For chars = 0 To filesGridView.Columns.Count - 1
-                                filesGridView.Rows(row).Cells(chars).Style.BackColor = Color.Red
+                            For col = 0 To filesGridView.Columns.Count - 1
+                                filesGridView.Rows(row).Cells(col).Style.BackColor = Color.Red
                             Next
                         End If
                     End If
@@ -291,8 +291,8 @@ Partial Public Class frmCEContentWiz
                     duplicateList.Add(filenm & "__" & filePath)
                 Else
                     filesGridView.Rows(row).Tag = False
-                    For chars = 0 To filesGridView.Columns.Count - 1
-                        filesGridView.Rows(row).Cells(chars).Style.BackColor = Color.LightGreen
+                    For col = 0 To filesGridView.Columns.Count - 1
+                        filesGridView.Rows(row).Cells(col).Style.BackColor = Color.LightGreen
                     Next
                 End If
 
