@@ -731,8 +731,6 @@ Partial Public Class frmCEDriverWiz
 
         PushProject()
 
-        Dim Cmd() As String = System.Environment.GetCommandLineArgs
-
         cmdFileWiz_Click(Nothing, Nothing)
         My.Forms.frmCEContentWiz.Close()
         Application.Exit()
@@ -823,12 +821,12 @@ Partial Public Class frmCEDriverWiz
     End Sub
     Private Sub MoveCatalogFile(ByVal SubProjectName As String, ByVal SubProjDir As String)
 
-        Dim File As Object = SubProjectName & ".pbcxml"
-        Dim SSorceFile As String = SubProjDir + "\" + File
+        Dim FileName As String = SubProjectName & ".pbcxml"
+        Dim SourceFile As String = SubProjDir + "\" + FileName
 
-        Dim DestinationFile As String = SubProjDir + "\Catalog\" + File
+        Dim DestinationFile As String = SubProjDir + "\Catalog\" + FileName
 
-        If Not System.IO.File.Exists(SSorceFile) Then Return
+        If Not System.IO.File.Exists(SourceFile) Then Return
 
         If Not System.IO.Directory.Exists(SubProjDir & "\Catalog") Then
             System.IO.Directory.CreateDirectory(SubProjDir & "\Catalog")
@@ -840,7 +838,7 @@ Partial Public Class frmCEDriverWiz
             System.IO.File.Delete(DestinationFile)
         End If
 
-        System.IO.File.Move(SSorceFile, DestinationFile)
+        System.IO.File.Move(SourceFile, DestinationFile)
 
     End Sub
 
