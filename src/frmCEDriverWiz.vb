@@ -249,13 +249,8 @@ Partial Public Class frmCEDriverWiz
     Dim MaxHeight As Integer = 1
     Dim counter As Integer = 0
 
-    ''' <summary>
-    ''' This is declared Object, unlike CheckBox9_8_Busy, so it holds a boxed Boolean. Each
-    ''' assignment of True or False stores a different boxed value rather than changing the existing
-    ''' one.
-    ''' </summary>
-    Dim CheckBox10_11_Busy As Object = False
-    Dim CheckBox_IO_Busy As Object = False
+    Dim CheckBox10_11_Busy As Boolean = False
+    Dim CheckBox_IO_Busy As Boolean = False
     Dim CheckBox9_8_Busy As Boolean = False
     Dim building As Boolean = False
 
